@@ -1,0 +1,5 @@
+Public Class SKPermission
+    Public Sub SKPerMision(ByVal code As String)
+        MainForm.lbllicense.Text = "License : " + code
+    End Sub
+End Class
