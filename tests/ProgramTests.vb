@@ -12,22 +12,21 @@ Public Class ProgramTests
         Return folder
     End Function
 
-    ' Runs xdotool with the given arguments, keeping this thread's windows answering, and ends it
-    ' if it overstays; gives what it printed.
-    Private Shared Function Xdotool(ByVal arguments As String) As String
-        Dim info As New ProcessStartInfo("xdotool", arguments)
-        info.UseShellExecute = False
-        info.RedirectStandardOutput = True
-        Using process = System.Diagnostics.Process.Start(info)
-            Dim output = process.StandardOutput.ReadToEndAsync()
-            Dim deadline = DateTime.Now.AddSeconds(60)
-            Do Until process.WaitForExit(20)
-                Application.DoEvents()
-                If DateTime.Now > deadline Then process.Kill()
-            Loop
-            Return output.Result
-        End Using
-    End Function
+    ' Runs xdotool with the given arguments, keeping this thread's windows answering, again while
+    ' it fails (a window that closes during its search fails it), for a minute at most.
+    Private Shared Sub Xdotool(ByVal arguments As String)
+        Dim deadline = DateTime.Now.AddSeconds(60)
+        Do
+            Using process = System.Diagnostics.Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})
+                Do Until process.WaitForExit(20)
+                    Application.DoEvents()
+                    If DateTime.Now > deadline Then process.Kill()
+                Loop
+                If process.ExitCode = 0 Then Return
+            End Using
+        Loop Until DateTime.Now > deadline
+        Assert.Fail("xdotool " & arguments)
+    End Sub
 
     ' Starts the program with SKID, presses Return on its message titled title, and waits for the
     ' program's end. Its exit code is not read: Mono may print a finalizer's trace at the end.
@@ -38,9 +37,7 @@ Public Class ProgramTests
         info.EnvironmentVariables("SKID") = skid
         info.EnvironmentVariables("MONO_IOMAP") = "all"
         Using started = System.Diagnostics.Process.Start(info)
-            Dim window = Xdotool("search --sync --name ^" & title & "$").Split(CChar(vbLf))(0)
-            Assert.NotEqual("", window)
-            Xdotool("windowfocus --sync " & window & " key Return")
+            Xdotool("search --sync --name ^" & title & "$ windowfocus --sync key Return")
             Dim ended = started.WaitForExit(30000)
             If Not ended Then started.Kill()
             Assert.True(ended, "the program did not end after its message")
