@@ -1,5 +1,5 @@
 ' Starts NORLAZO.exe under Mono in a fresh folder, as the README does, and answers its message
-' with xdotool.
+' with xdotool; MainForm's key box and conset's work on it are tried in this process.
 Public Class ProgramTests
 
     Private Shared ReadOnly Program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NORLAZO.exe")
