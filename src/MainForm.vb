@@ -57,8 +57,8 @@ Public Class MainForm
             MsgBox("Please Update SKID", MsgBoxStyle.Information, "S.SolsaTro")
             End
         End If
-        Dim DriveLetter As String
-        DriveLetter = Trim(Environ("SKID"))
+        Dim Skid As String
+        Skid = Trim(Environ("SKID"))
         Dim strComputer = System.Environment.MachineName
         ' Keeps the last four characters of SKID, e.g. "ABCDEFGH" gives "EFGH"; the length check
         ' above keeps the start position at 1 or more.
@@ -98,7 +98,7 @@ Public Class MainForm
         FileOpen(1, conset.SKCurDir + "\License.txt", OpenMode.Output, OpenAccess.Write, OpenShare.Default, Len(1))
         PrintLine(1, strComputer)
         PrintLine(1, "Your License Key (" + Trim(conset.compcode) + conset.SKCompID + ")")
-        PrintLine(1, DriveLetter)
+        PrintLine(1, Skid)
         FileClose(1)
         MsgBox("LicenseKey Generated to " + conset.SKCurDir + "\License.Txt")
         End
