@@ -33,16 +33,16 @@ Public Class MainForm
     Private Sub mainform_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         conset.SKCurDir = CurDir()
         FileOpen(1, conset.SKCurDir + "\jewellers.txt", OpenMode.Input, OpenAccess.Read, OpenShare.Default, Len(1))
-        Dim temp As Object
-        temp = 0
+        Dim lineNumber As Integer
+        lineNumber = 0
         Do While Not EOF(1)
-            temp = temp + 1
-            Dim s As Object
-            s = LineInput(1)
-            If temp = 1 Then
+            lineNumber = lineNumber + 1
+            Dim companyLine As String
+            companyLine = LineInput(1)
+            If lineNumber = 1 Then
                 ' Keeps the first line from its 13th character on; a shorter line gives an empty
                 ' code.
-                conset.compcode = Mid(Trim(s), 13)
+                conset.compcode = Mid(Trim(companyLine), 13)
             End If
         Loop
         FileClose(1)
@@ -67,21 +67,21 @@ Public Class MainForm
             MsgBox("Please Update SKID", MsgBoxStyle.Information, "S.SolsaTro")
             End
         End If
-        Dim ss As Object
+        Dim yearLine As String
         ' File number 1 is reused, so each earlier file must be closed before this open.
         FileOpen(1, conset.SKCurDir + "\YEAR.TXT", OpenMode.Input)
-        temp = 0
+        lineNumber = 0
         Do While Not EOF(1)
-            temp = temp + 1
-            ss = LineInput(1)
-            If temp = 1 Then
-                conset.FrDate = Mid(Trim(ss), 13)
+            lineNumber = lineNumber + 1
+            yearLine = LineInput(1)
+            If lineNumber = 1 Then
+                conset.FrDate = Mid(Trim(yearLine), 13)
             End If
-            If temp = 2 Then
-                conset.ToDate = Mid(Trim(ss), 13)
+            If lineNumber = 2 Then
+                conset.ToDate = Mid(Trim(yearLine), 13)
             End If
-            If temp = 3 Then
-                conset.dirr = Mid(Trim(ss), 13)
+            If lineNumber = 3 Then
+                conset.dirr = Mid(Trim(yearLine), 13)
             End If
         Loop
         FileClose(1)
