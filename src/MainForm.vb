@@ -28,7 +28,6 @@ Public Class MainForm
     Dim MenuShow As Boolean
     Shared r As Integer = 0
     Private Sub mainform_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Dim f As New Font("Arial", 14)
     End Sub
     Private Sub mainform_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         conset.SKCurDir = CurDir()
