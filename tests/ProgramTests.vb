@@ -1,5 +1,6 @@
-' Starts NORLAZO.exe under Mono in a fresh folder, as the README does, and answers its message
-' with xdotool; MainForm's key box and conset's work on it are tried in this process.
+' Starts NORLAZO.exe under Mono in a fresh folder with the shipped input files, as the README
+' does, and answers its message with xdotool; MainForm's key box and conset's work on it are tried
+' in this process.
 Public Class ProgramTests
 
     Private Shared ReadOnly Program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NORLAZO.exe")
@@ -7,8 +8,9 @@ Public Class ProgramTests
     Private Shared Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        File.WriteAllText(Path.Combine(folder, "jewellers.txt"), "COMPANYCODE:AB123" & vbCrLf)
-        File.WriteAllText(Path.Combine(folder, "YEAR.TXT"), "FROMDATE   :01/Apr/2026" & vbCrLf & "TODATE     :31/Mar/2027" & vbCrLf & "DIRECTORY  :2026" & vbCrLf)
+        For Each name In {"jewellers.txt", "YEAR.TXT"}
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), Path.Combine(folder, name))
+        Next
         Return folder
     End Function
 
