@@ -27,8 +27,6 @@ Public Class MainForm
     Dim StrMnuNameO As String
     Dim MenuShow As Boolean
     Shared r As Integer = 0
-    Private Sub mainform_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-    End Sub
     Private Sub mainform_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         conset.SKCurDir = CurDir()
         FileOpen(1, conset.SKCurDir + "\jewellers.txt", OpenMode.Input, OpenAccess.Read, OpenShare.Default, Len(1))
